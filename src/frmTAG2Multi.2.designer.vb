@@ -1,0 +1,60 @@
+Option Strict Off
+Option Explicit On
+Partial Public Class frmTAG2Multi
+	Inherits System.Windows.Forms.Form
+	Friend WithEvents txtPubURL As System.Windows.Forms.TextBox
+	Friend WithEvents lblPubURL As System.Windows.Forms.Label
+	Friend WithEvents lblPayURL As System.Windows.Forms.Label
+	Friend WithEvents lblINetRadioURL As System.Windows.Forms.Label
+	Friend WithEvents lblAudioSRCURL As System.Windows.Forms.Label
+	Friend WithEvents lblAudioFileURL As System.Windows.Forms.Label
+	Friend WithEvents lblArtistURL As System.Windows.Forms.Label
+	Friend WithEvents lblCopyInfURL As System.Windows.Forms.Label
+	Friend WithEvents Panel11 As System.Windows.Forms.Panel
+	Friend WithEvents lblRatingRating As System.Windows.Forms.Label
+	Friend WithEvents lblRatingCounter As System.Windows.Forms.Label
+	Friend WithEvents lblRatingUser As System.Windows.Forms.Label
+	Friend WithEvents txtRatingUser As System.Windows.Forms.TextBox
+	Friend WithEvents txtRatingRating As System.Windows.Forms.NumericUpDown
+	Friend WithEvents txtRatingCounter As System.Windows.Forms.NumericUpDown
+	Friend WithEvents RatingList As System.Windows.Forms.ListView
+	Friend WithEvents ColumnHeader8 As System.Windows.Forms.ColumnHeader
+	Friend WithEvents ColumnHeader9 As System.Windows.Forms.ColumnHeader
+	Friend WithEvents ColumnHeader10 As System.Windows.Forms.ColumnHeader
+	Friend WithEvents btnMoveRating As System.Windows.Forms.Button
+	Friend WithEvents btnRemoveRating As System.Windows.Forms.Button
+	Friend WithEvents btnAddRating As System.Windows.Forms.Button
+	Friend WithEvents lblInfo As System.Windows.Forms.Label
+	Friend WithEvents Panel12 As System.Windows.Forms.Panel
+	Friend WithEvents ColumnHeader11 As System.Windows.Forms.ColumnHeader
+	Friend WithEvents ColumnHeader12 As System.Windows.Forms.ColumnHeader
+	Friend WithEvents Panel13 As System.Windows.Forms.Panel
+	Friend WithEvents ColumnHeader13 As System.Windows.Forms.ColumnHeader
+	Friend WithEvents ColumnHeader14 As System.Windows.Forms.ColumnHeader
+	Friend WithEvents txtWXXXContent As System.Windows.Forms.TextBox
+	Friend WithEvents btnRemoveWXXX As System.Windows.Forms.Button
+	Friend WithEvents btnAddWXXX As System.Windows.Forms.Button
+	Friend WithEvents lblWXXXContent As System.Windows.Forms.Label
+	Friend WithEvents lblWXXXDesc As System.Windows.Forms.Label
+	Friend WithEvents txtWXXXDesc As System.Windows.Forms.TextBox
+	Friend WithEvents WXXXList As System.Windows.Forms.ListView
+	Friend WithEvents txtTXXXContent As System.Windows.Forms.TextBox
+	Friend WithEvents btnRemoveTXXX As System.Windows.Forms.Button
+	Friend WithEvents btnAddTXXX As System.Windows.Forms.Button
+	Friend WithEvents lblTXXXContent As System.Windows.Forms.Label
+	Friend WithEvents lblTXXXDesc As System.Windows.Forms.Label
+	Friend WithEvents txtTXXXDesc As System.Windows.Forms.TextBox
+	Friend WithEvents TXXXList As System.Windows.Forms.ListView
+	Friend WithEvents btnMoveGenre As System.Windows.Forms.Button
+	Friend WithEvents btnMoveComment As System.Windows.Forms.Button
+	Friend WithEvents btnMoveLyrics As System.Windows.Forms.Button
+	Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+	Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+	Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+	Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
+	Friend WithEvents CheckBox5 As System.Windows.Forms.CheckBox
+	Friend WithEvents CheckBox6 As System.Windows.Forms.CheckBox
+	Friend WithEvents CheckBox7 As System.Windows.Forms.CheckBox
+	Friend WithEvents CheckBox8 As System.Windows.Forms.CheckBox
+	Friend WithEvents CheckBox9 As System.Windows.Forms.CheckBox
+End Class

@@ -1,0 +1,52 @@
+Partial Class frmTAG2Multi
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnAddPicture As System.Windows.Forms.Button
+    Friend WithEvents lblCOMM As System.Windows.Forms.Label
+    Friend WithEvents lblCOMMLan As System.Windows.Forms.Label
+    Friend WithEvents lblCOMMDesc As System.Windows.Forms.Label
+    Friend WithEvents lblMediaTyp As System.Windows.Forms.Label
+    Friend WithEvents lblPicPath As System.Windows.Forms.Label
+    Friend WithEvents lblPicType As System.Windows.Forms.Label
+    Friend WithEvents lblPicDesc As System.Windows.Forms.Label
+    Friend WithEvents lblLyrics As System.Windows.Forms.Label
+    Friend WithEvents lblLyLan As System.Windows.Forms.Label
+    Friend WithEvents lblLyDesc As System.Windows.Forms.Label
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents txtBand As System.Windows.Forms.TextBox
+    Friend WithEvents txtComposer As System.Windows.Forms.TextBox
+    Friend WithEvents txtModified As System.Windows.Forms.TextBox
+    Friend WithEvents txtConductor As System.Windows.Forms.TextBox
+    Friend WithEvents lblBand As System.Windows.Forms.Label
+    Friend WithEvents lblComposer As System.Windows.Forms.Label
+    Friend WithEvents lblConductor As System.Windows.Forms.Label
+    Friend WithEvents lblModified As System.Windows.Forms.Label
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents txtContent As System.Windows.Forms.TextBox
+    Friend WithEvents txtSubTitle As System.Windows.Forms.TextBox
+    Friend WithEvents lblSubTitle As System.Windows.Forms.Label
+    Friend WithEvents lblContent As System.Windows.Forms.Label
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents txtOArtist As System.Windows.Forms.TextBox
+    Friend WithEvents lblOArtist As System.Windows.Forms.Label
+    Friend WithEvents txtOAlbum As System.Windows.Forms.TextBox
+    Friend WithEvents txtOLyWriter As System.Windows.Forms.TextBox
+    Friend WithEvents txtOFilename As System.Windows.Forms.TextBox
+    Friend WithEvents lblOFilename As System.Windows.Forms.Label
+    Friend WithEvents lblOLyWriter As System.Windows.Forms.Label
+    Friend WithEvents lblOAlbum As System.Windows.Forms.Label
+    Friend WithEvents txtOOwner As System.Windows.Forms.TextBox
+    Friend WithEvents lblOOwner As System.Windows.Forms.Label
+    Friend WithEvents lblBPM As System.Windows.Forms.Label
+    Friend WithEvents Panel10 As System.Windows.Forms.Panel
+    Friend WithEvents txtPayURL As System.Windows.Forms.TextBox
+    Friend WithEvents txtINetRadioURL As System.Windows.Forms.TextBox
+    Friend WithEvents txtAudioSRCURL As System.Windows.Forms.TextBox
+    Friend WithEvents txtCopyInfURL As System.Windows.Forms.TextBox
+    Friend WithEvents txtArtistURL As System.Windows.Forms.TextBox
+    Friend WithEvents txtAudioFileURL As System.Windows.Forms.TextBox
+    Friend WithEvents txtCOMMInfURL As System.Windows.Forms.TextBox
+    Friend WithEvents lblCOMMInfURL As System.Windows.Forms.Label
+End Class
