@@ -1,0 +1,56 @@
+Imports System.IO
+
+''' <summary>
+''' The program's start and the helpers both dialogs call.
+''' </summary>
+Public Module main
+
+    Public Sub Main(ByVal args() As String)
+        Application.EnableVisualStyles()
+        objResources = New Resources(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Languages" & Path.DirectorySeparatorChar & "English.txt"))
+        Dim frm As New frmMain
+        For Each strArg As String In args
+            frm.AddPath(strArg)
+        Next
+        Application.Run(frm)
+    End Sub
+
+    ''' <summary>
+    ''' Keeps the form's size and position under its name.
+    ''' </summary>
+    Public Sub SaveFormSettings(ByVal frm As Form)
+        objSettings.FormBounds(frm.Name) = frm.Bounds
+    End Sub
+
+    ''' <summary>
+    ''' Puts back the size and position that SaveFormSettings kept for this form, if any.
+    ''' </summary>
+    Public Sub LoadFormSettings(ByVal frm As Form)
+        If objSettings.FormBounds.ContainsKey(frm.Name) Then
+            frm.StartPosition = FormStartPosition.Manual
+            frm.Bounds = CType(objSettings.FormBounds(frm.Name), Rectangle)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The path relative to the folder, e.g. pics/a.jpg or ../a.jpg; a path on another root stays
+    ''' absolute.
+    ''' </summary>
+    Public Function GetRelativePath(ByVal strFolder As String, ByVal strPath As String) As String
+        Dim chrSep As Char = Path.DirectorySeparatorChar
+        Dim strFull As String = Path.GetFullPath(strPath)
+        If Path.GetPathRoot(Path.GetFullPath(strFolder)) <> Path.GetPathRoot(strFull) Then Return strFull
+        Dim astrFolder() As String = Path.GetFullPath(strFolder).TrimEnd(chrSep).Split(chrSep)
+        Dim astrPath() As String = strFull.Split(chrSep)
+        Dim i As Integer = 0
+        While i < astrFolder.Length AndAlso i < astrPath.Length - 1 AndAlso astrFolder(i) = astrPath(i)
+            i += 1
+        End While
+        Dim strResult As String = ""
+        For j As Integer = i To astrFolder.Length - 1
+            strResult &= ".." & chrSep
+        Next
+        Return strResult & String.Join(chrSep, astrPath, i, astrPath.Length - i)
+    End Function
+
+End Module
