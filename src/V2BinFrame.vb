@@ -44,7 +44,7 @@ Public Class V2BinFrame
         'read the binary data to the byte array
         mstrTAG.Read(abytData, 0, CInt(lngDataSize))
 
-        ' Encrypted frames store nothing here, and the data array is left unchanged.
+        ' Encrypted frames keep their data as read (less unsync), so that it is written back unchanged.
         If Not MyBase.FEncrypted Then
             If MyBase.FUnsyncUsed Then
                 ' Unsync is removed before decompressing, since the unsynchronised bytes are the
@@ -59,6 +59,8 @@ Public Class V2BinFrame
             End If
             ReDim abytBinary(abytData.GetUpperBound(0))
             Array.Copy(abytData, 0, abytBinary, 0, abytBinary.Length)
+        Else
+            abytBinary = If(MyBase.FUnsyncUsed, ID3Functions.RemoveUnsync(abytData), abytData)
         End If
 
         Return True

@@ -48,9 +48,9 @@ Partial Public Class frmTAG2
 
                 Try
                     ' The proposed name takes the MIME subtype after the last slash, so image/png
-                    ' gives png, and uses it to replace the extension text in the MP3's name. A
+                    ' gives .png, and uses it to replace the extension text in the MP3's name. A
                     ' MIME type with no slash is used whole, because LastIndexOf returns -1.
-                    SaveFileDialog.FileName = MP3.FI.Name.Replace(MP3.FI.Extension, v2PIC.MIMEType.Substring(v2PIC.MIMEType.LastIndexOf("/") + 1))
+                    SaveFileDialog.FileName = MP3.FI.Name.Replace(MP3.FI.Extension, "." & v2PIC.MIMEType.Substring(v2PIC.MIMEType.LastIndexOf("/") + 1))
 
                     If SaveFileDialog.ShowDialog() = DialogResult.OK Then
 
@@ -102,7 +102,7 @@ Partial Public Class frmTAG2
                 SaveFileDialog.InitialDirectory = MP3.FI.DirectoryName
 
                 Try
-                    SaveFileDialog.FileName = MP3.FI.Name.Replace(MP3.FI.Extension, v2PIC.MIMEType.Substring(v2PIC.MIMEType.LastIndexOf("/") + 1))
+                    SaveFileDialog.FileName = MP3.FI.Name.Replace(MP3.FI.Extension, "." & v2PIC.MIMEType.Substring(v2PIC.MIMEType.LastIndexOf("/") + 1))
 
                     If SaveFileDialog.ShowDialog() = DialogResult.OK Then
 

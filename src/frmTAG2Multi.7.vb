@@ -332,7 +332,7 @@ Partial Public Class frmTAG2Multi
         txtAlbum.Text = vstrTemp
     End Sub
 
-    Private Sub btnAddGenre_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnAddGenre_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddGenre.Click
         ' Only spaces are trimmed. Blank text and an exact duplicate are not added.
         If Not GenreList.Items.Contains(cmbGenre.Text.Trim(" "c)) And Not cmbGenre.Text.Trim(" "c) = "" Then
             GenreList.Items.Add(cmbGenre.Text.Trim(" "c))
@@ -340,14 +340,14 @@ Partial Public Class frmTAG2Multi
         End If
     End Sub
 
-    Private Sub btnRemoveGenre_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnRemoveGenre_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemoveGenre.Click
         GenreList.Items.Remove(GenreList.SelectedItem)
         cmbGenre.Text = ""
         ' CheckBox9 is checked whenever the genre list loses an entry or is reordered.
         CheckBox9.Checked = True
     End Sub
 
-    Private Sub btnRemoveComment_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnRemoveComment_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRemoveComment.Click
         Try
             ' Errors are swallowed, and then the remaining fields are not cleared.
             CommentList.Items.Remove(CommentList.FocusedItem)
@@ -383,7 +383,7 @@ Partial Public Class frmTAG2Multi
 
 #Region "  Lyrics"
 
-    Private Sub btnRemoveLyrics_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnRemoveLyrics_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRemoveLyrics.Click
         Try
             LyricsList.Items.Remove(LyricsList.FocusedItem)
             Me.txtLDescriptor.Text = ""
@@ -397,7 +397,7 @@ Partial Public Class frmTAG2Multi
 
 #Region "  Bild"
 
-    Private Sub btnRemovePicture_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnRemovePicture_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRemovePicture.Click
         Try
             PicList.Items.Remove(PicList.FocusedItem)
             txtPDescriptor.Text = ""
@@ -534,7 +534,7 @@ Partial Public Class frmTAG2Multi
         End If
     End Sub
 
-    Private Sub PicList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PicList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicList.Click
         Dim V2APICTemp As V2APICFrame = CType(PicList.FocusedItem.Tag, V2APICFrame)
         Try
             ' Releases the previous picture and its streams before the new one is loaded.
