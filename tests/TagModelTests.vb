@@ -82,6 +82,17 @@ Public Class TagModelTests
         Return abytOut
     End Function
 
+    ''' <summary>
+    ''' Data length indicator and zlib data of a compressed 2.4 frame.
+    ''' </summary>
+    Private Shared Function Compressed(ByVal abytData() As Byte) As Byte()
+        Dim mstrZip As New MemoryStream
+        Using zstr As New ICSharpCode.SharpZipLib.Zip.Compression.Streams.DeflaterOutputStream(mstrZip)
+            zstr.Write(abytData, 0, abytData.Length)
+        End Using
+        Return Bytes(Size(abytData.Length, True), mstrZip.ToArray)
+    End Function
+
     Private Function MakeFile(ByVal strName As String, ByVal ParamArray aabytParts As Byte()()) As String
         Dim strFile As String = Path.Combine(strDir, strName)
         File.WriteAllBytes(strFile, Bytes(aabytParts))
@@ -150,18 +161,13 @@ Public Class TagModelTests
     <Fact>
     Public Sub ReadsV24Tag()
         Dim abytPicture() As Byte = {1, 2, 3, 4}
-        Dim abytPacked() As Byte = Bytes(0, "Packed artist")
-        Dim mstrZip As New MemoryStream
-        Using zstr As New ICSharpCode.SharpZipLib.Zip.Compression.Streams.DeflaterOutputStream(mstrZip)
-            zstr.Write(abytPacked, 0, abytPacked.Length)
-        End Using
         Dim MP3 As New MP3(MakeFile("v24.mp3", Tag(4, &H40,
             Bytes(0, 0, 0, 6, 1, 0),
             Frame("TIT2", 4, Bytes(3, Encoding.UTF8.GetBytes("Grüße ☺"), 0)),
             Frame("TALB", 4, Bytes(2, Encoding.BigEndianUnicode.GetBytes("Ω album"))),
             Frame("TCON", 4, Bytes(0, "Rock", 0, "Pop")),
             Frame("TIPL", 4, Bytes(1, Utf16("producer" & ControlChars.NullChar & "Bob"))),
-            Frame("TPE1", 4, Bytes(Size(abytPacked.Length, True), mstrZip.ToArray), &H9),
+            Frame("TPE1", 4, Compressed(Bytes(0, "Packed artist")), &H9),
             Frame("TXXX", 4, Unsync(Bytes(0, "ÿ", 0, "ÿÿ")), &H2),
             Frame("APIC", 4, Bytes(0, "image/jpeg", 0, 0, "", 0, abytPicture)),
             Frame("APIC", 4, Bytes(0, "-->", 0, 8, "", 0, "cover.jpg")),
@@ -213,7 +219,8 @@ Public Class TagModelTests
     <InlineData(3)>
     <InlineData(4)>
     Public Sub SaveRewritesEveryFrameUnchanged(ByVal intVersion As Integer)
-        Dim abytPicture() As Byte = {9, 8, 7, 6, 5}
+        Dim abytPicture(199) As Byte ' more than 127 bytes: a plain size is not a synchsafe one
+        abytPicture(199) = 9
         Dim abytFrames() As Byte = Bytes(
             Frame("TIT2", intVersion, Bytes(0, "Title é")),
             Frame("TPE1", intVersion, Bytes(1, Utf16("Ärtist ☺"))),
@@ -272,13 +279,17 @@ Public Class TagModelTests
         Assert.Equal(Bytes(4, 5, 6), ReadPicture(MP3, Included))
     End Sub
 
+    ''' <summary>
+    ''' Also a compressed frame: it is written plain.
+    ''' </summary>
     <Fact>
     Public Sub WriteUnsyncUnsynchronisesV24Frames()
         Dim abytPicture() As Byte = {&HFF, &HE0, &HFF}
         Dim strFile As String = MakeFile("unsync.mp3", Tag(4, 0,
             Frame("TXXX", 4, Bytes(0, "ÿ", 0, "ÿ")),
             Frame("APIC", 4, Bytes(0, "image/png", 0, 3, "", 0, abytPicture)),
-            Frame("XYZW", 4, Bytes(&HFF, &HFF))), Audio(2))
+            Frame("XYZW", 4, Bytes(&HFF, &HFF)),
+            Frame("TPE1", 4, Compressed(Bytes(0, "Packed ÿ")), &H9)), Audio(2))
         Dim MP3 As New MP3(strFile)
         Declarations.objSettings.WriteUnsync = True
         Try
@@ -296,6 +307,7 @@ Public Class TagModelTests
         Assert.Equal({"ÿ", "ÿ"}, {MP3.V2TAG.GetFrame("TXXX").Descriptor, MP3.V2TAG.GetFrame("TXXX").Content})
         Assert.Equal(Bytes(&HFF, &HFF), MP3.V2TAG.GetFrame("XYZW").BinaryData)
         Assert.True(MP3.V2TAG.GetFrame("XYZW").FUnsyncUsed)
+        Assert.Equal("Packed ÿ", MP3.V2TAG.GetFrame("TPE1").Content)
     End Sub
 
     ''' <summary>
