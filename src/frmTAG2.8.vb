@@ -261,15 +261,6 @@ Partial Public Class frmTAG2
         Return Item
     End Function
 
-    ''' <summary>
-    ''' The row whose first column is Key (and third column Language, when given), or -1.
-    ''' </summary>
-    Private Function FindRow(ByVal List As ListView, ByVal Key As String, Optional ByVal Language As String = Nothing) As Integer
-        For Each Item As ListViewItem In List.Items
-            If Item.Text = Key And (Language Is Nothing OrElse Item.SubItems(2).Text = Language) Then Return Item.Index
-        Next
-        Return -1
-    End Function
 
     ''' <summary>
     ''' Matches Parts against the end of the file's path without its extension ("\" in the format

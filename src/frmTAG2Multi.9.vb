@@ -403,15 +403,6 @@ Partial Public Class frmTAG2Multi
         Return List.Items.Insert(Index, item)
     End Function
 
-    ''' <summary>
-    ''' The row whose first column is Key (and third column Language, when given), or -1.
-    ''' </summary>
-    Private Function FindRow(ByVal List As ListView, ByVal Key As String, Optional ByVal Language As String = Nothing) As Integer
-        For Each item As ListViewItem In List.Items
-            If item.Text = Key And (Language Is Nothing OrElse item.SubItems(2).Text = Language) Then Return item.Index
-        Next
-        Return -1
-    End Function
 
 #End Region
 

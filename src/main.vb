@@ -53,4 +53,14 @@ Public Module main
         Return strResult & String.Join(chrSep, astrPath, i, astrPath.Length - i)
     End Function
 
+    ''' <summary>
+    ''' The row whose first column is Key (and third column Language, when given), or -1.
+    ''' </summary>
+    Public Function FindRow(ByVal List As ListView, ByVal Key As String, Optional ByVal Language As String = Nothing) As Integer
+        For Each item As ListViewItem In List.Items
+            If item.Text = Key And (Language Is Nothing OrElse item.SubItems(2).Text = Language) Then Return item.Index
+        Next
+        Return -1
+    End Function
+
 End Module
