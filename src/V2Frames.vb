@@ -99,7 +99,7 @@ Public Class V2LDCFrame
 End Class
 
 ''' <summary>
-''' User text frames (TXXX): descriptor and text.
+''' User text and URL frames (TXXX, WXXX): descriptor and text; WXXX's URL is always ISO-8859-1.
 ''' </summary>
 <Serializable()> _
 Public Class V2TXXXFrame
@@ -121,50 +121,21 @@ Public Class V2TXXXFrame
         If abytData Is Nothing OrElse abytData.Length = 0 Then Return False
         Dim intPos As Integer = 1
         Descriptor = ReadText(abytData(0), abytData, intPos)
-        Content = ReadText(abytData(0), abytData, intPos, True)
+        If FID = "WXXX" Then Content = ReadText(0, abytData, intPos) Else Content = ReadText(abytData(0), abytData, intPos, True)
         Return True
     End Function
 
     Public Function CreateFrame(ByVal MP3 As MP3) As Byte()
+        If FID = "WXXX" Then
+            Dim bytURLEncoding As Byte = TextEncoding(Descriptor)
+            Return CreateFrameBytes(MP3, JoinBytes(New Byte() {bytURLEncoding}, EncodeText(bytURLEncoding, Descriptor, True), Latin1.GetBytes(Content)))
+        End If
         Dim bytEncoding As Byte = TextEncoding(Descriptor, Content)
         Return CreateFrameBytes(MP3, JoinBytes(New Byte() {bytEncoding}, EncodeText(bytEncoding, Descriptor, True), EncodeText(bytEncoding, Content, False)))
     End Function
 
 End Class
 
-''' <summary>
-''' User URL frames (WXXX): descriptor and URL (always ISO-8859-1).
-''' </summary>
-<Serializable()> _
-Public Class V2WXXXFrame
-    Inherits V2FrameHeader
-
-    Public Descriptor As String = ""
-    Public Content As String = ""
-
-    Public Sub New()
-        MyBase.New("WXXX")
-    End Sub
-
-    Public Sub New(ByVal strID As String)
-        MyBase.New(strID)
-    End Sub
-
-    Public Function GetFrame(ByVal MP3 As MP3, ByVal mstrTAG As MemoryStream) As Boolean
-        Dim abytData() As Byte = GetFrameData(MP3, mstrTAG)
-        If abytData Is Nothing OrElse abytData.Length = 0 Then Return False
-        Dim intPos As Integer = 1
-        Descriptor = ReadText(abytData(0), abytData, intPos)
-        Content = ReadText(0, abytData, intPos)
-        Return True
-    End Function
-
-    Public Function CreateFrame(ByVal MP3 As MP3) As Byte()
-        Dim bytEncoding As Byte = TextEncoding(Descriptor)
-        Return CreateFrameBytes(MP3, JoinBytes(New Byte() {bytEncoding}, EncodeText(bytEncoding, Descriptor, True), Latin1.GetBytes(Content)))
-    End Function
-
-End Class
 
 ''' <summary>
 ''' Ratings (POPM): user (an e-mail address), rating 0-255 and play counter.

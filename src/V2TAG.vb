@@ -142,8 +142,7 @@ Public Class V2TAG
 
     Private Function NewFrame(ByVal strID As String) As Object
         Select Case strID
-            Case "TXXX" : Return New V2TXXXFrame
-            Case "WXXX" : Return New V2WXXXFrame
+            Case "TXXX", "WXXX" : Return New V2TXXXFrame
             Case "COMM", "USLT" : Return New V2LDCFrame
             Case "APIC" : Return New V2APICFrame
             Case "POPM" : Return New V2POPMFrame

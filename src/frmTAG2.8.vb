@@ -99,7 +99,7 @@ Partial Public Class frmTAG2
                 ' The printable characters of the data stand for its content.
                 Dim strContent As String = ""
                 If Frame.BinaryData IsNot Nothing Then strContent = Regex.Replace(System.Text.Encoding.GetEncoding(28591).GetString(Frame.BinaryData), "[\x00-\x1F\x7F-\x9F]", "")
-                PutRow(NotSupportList, -1, Frame, Frame.FID, strContent).Checked = True
+                PutRow(NotSupportList, -1, Frame, Frame.FID, strContent)
             End If
         Next
     End Sub
@@ -231,25 +231,7 @@ Partial Public Class frmTAG2
         Next
     End Sub
 
-    Private Function ListPairs(ByVal List As ListView) As String
-        Dim strContent As String = ""
-        For Each Item As ListViewItem In List.Items
-            strContent &= ControlChars.NullChar & Item.Text & ControlChars.NullChar & Item.SubItems(1).Text
-        Next
-        If strContent <> "" Then strContent = strContent.Substring(1)
-        Return strContent
-    End Function
 
-    ''' <summary>
-    ''' A row with Tag = Frame, added at the end (Index -1) or put in place of row Index.
-    ''' </summary>
-    Private Function PutRow(ByVal List As ListView, ByVal Index As Integer, ByVal Frame As Object, ByVal ParamArray Texts() As String) As ListViewItem
-        Dim Item As New ListViewItem(Texts)
-        Item.Tag = Frame
-        If Index < 0 Then Return List.Items.Add(Item)
-        List.Items.RemoveAt(Index)
-        Return List.Items.Insert(Index, Item)
-    End Function
 
     ''' <summary>
     ''' A picture row as PicList_Click reads it: type text as in cmbPicType, "True"/"False", and
@@ -370,7 +352,7 @@ Partial Public Class frmTAG2
     End Sub
     Private Sub btnAddWXXX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddWXXX.Click
         If txtWXXXDesc.Text = "" Or txtWXXXContent.Text = "" Then Exit Sub
-        Dim Frame As New V2WXXXFrame("WXXX")
+        Dim Frame As New V2TXXXFrame("WXXX")
         Frame.Descriptor = txtWXXXDesc.Text
         Frame.Content = txtWXXXContent.Text
         Dim intIndex As Integer = FindRow(WXXXList, Frame.Descriptor)

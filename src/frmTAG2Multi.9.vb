@@ -150,16 +150,6 @@ Partial Public Class frmTAG2Multi
         End If
     End Sub
 
-    ''' <summary>
-    ''' The rows as "first column NUL second column" pairs joined by NUL (TIPL, IPLS, TMCL).
-    ''' </summary>
-    Private Function ListPairs(ByVal List As ListView) As String
-        Dim Pairs As New ArrayList
-        For Each item As ListViewItem In List.Items
-            Pairs.Add(item.Text & ControlChars.NullChar & item.SubItems(1).Text)
-        Next
-        Return Join(Pairs.ToArray, ControlChars.NullChar)
-    End Function
 
     ''' <summary>
     ''' A deep copy of a frame, as V2BinFrame.Clone does.
@@ -374,7 +364,7 @@ Partial Public Class frmTAG2Multi
 
     Private Sub btnAddWXXX_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAddWXXX.Click
         If txtWXXXDesc.Text = "" Or txtWXXXContent.Text = "" Then Exit Sub
-        Dim V2WXXX As New V2WXXXFrame("WXXX")
+        Dim V2WXXX As New V2TXXXFrame("WXXX")
         V2WXXX.Descriptor = txtWXXXDesc.Text
         V2WXXX.Content = txtWXXXContent.Text
         PutRow(WXXXList, FindRow(WXXXList, V2WXXX.Descriptor), V2WXXX, V2WXXX.Descriptor, V2WXXX.Content)
@@ -390,18 +380,6 @@ Partial Public Class frmTAG2Multi
         PutRow(TMCLList, FindRow(TMCLList, txtMusicianInst.Text), Nothing, txtMusicianInst.Text, txtMusicianName.Text)
     End Sub
 
-    ''' <summary>
-    ''' A row with Tag = Frame, added at the end (Index -1) or put in place of row Index. It starts
-    ''' checked: only checked rows are written.
-    ''' </summary>
-    Private Function PutRow(ByVal List As ListView, ByVal Index As Integer, ByVal Frame As Object, ByVal ParamArray Texts() As String) As ListViewItem
-        Dim item As New ListViewItem(Texts)
-        item.Tag = Frame
-        item.Checked = True
-        If Index < 0 Then Return List.Items.Add(item)
-        List.Items.RemoveAt(Index)
-        Return List.Items.Insert(Index, item)
-    End Function
 
 
 #End Region

@@ -63,4 +63,29 @@ Public Module main
         Return -1
     End Function
 
+    ''' <summary>
+    ''' A row with Tag = Frame, added at the end (Index -1) or put in place of row Index. It starts
+    ''' checked: in lists with checkboxes only checked rows are written.
+    ''' </summary>
+    Public Function PutRow(ByVal List As ListView, ByVal Index As Integer, ByVal Frame As Object, ByVal ParamArray Texts() As String) As ListViewItem
+        Dim item As New ListViewItem(Texts)
+        item.Tag = Frame
+        item.Checked = True
+        If Index < 0 Then Return List.Items.Add(item)
+        List.Items.RemoveAt(Index)
+        Return List.Items.Insert(Index, item)
+    End Function
+
+    ''' <summary>
+    ''' The rows as pairs "first column NUL second column" joined by NUL (TIPL, IPLS, TMCL).
+    ''' </summary>
+    Public Function ListPairs(ByVal List As ListView) As String
+        Dim strContent As String = ""
+        For Each item As ListViewItem In List.Items
+            strContent &= ControlChars.NullChar & item.Text & ControlChars.NullChar & item.SubItems(1).Text
+        Next
+        If strContent <> "" Then strContent = strContent.Substring(1)
+        Return strContent
+    End Function
+
 End Module
