@@ -92,9 +92,12 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Writes every changed file and shows it as read again.
+    ''' Writes every changed file and shows it as read again. The undo steps go: their tags point
+    ''' into the files as they were (embedded pictures).
     ''' </summary>
     Private Sub mnuSave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuSave.Click
+        UNDOList.Clear()
+        UnDoEnable(False, False)
         For Each item As ListViewItem In MP3View.Items
             If CType(item.Tag, MP3).Changed Then
                 CType(item.Tag, MP3).Save()

@@ -541,6 +541,7 @@ Partial Public Class frmTAG2
                 APICView.Image = Image.FromStream(PicFStream)
                 txtPicPath.Text = OpenFileDialog.FileName
                 chkPicInclude.Enabled = True
+                chkPicRelativPath.Enabled = True
                 chkPicInclude.Checked = False
                 btnAddPicture.Enabled = True
                 Try
