@@ -124,6 +124,17 @@ Public Module ID3Functions
         Return Encoding.Unicode.GetBytes(ChrW(&HFEFF) & strText)
     End Function
 
+    ''' <summary>
+    ''' A deep copy through BinaryFormatter, as V2BinFrame.Clone makes one: of a frame or a whole tag.
+    ''' </summary>
+    Public Function DeepCopy(ByVal objSource As Object) As Object
+        Dim bfm As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
+        Dim ms As New MemoryStream()
+        bfm.Serialize(ms, objSource)
+        ms.Position = 0
+        Return bfm.Deserialize(ms)
+    End Function
+
 #End Region
 
 End Module

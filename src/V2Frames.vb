@@ -250,7 +250,8 @@ Public Class V2APICFrame
 
     ''' <summary>
     ''' Takes the picture from where it is: the MP3 (or TempPath) while embedded, the file at Path when
-    ''' Include, else writes a link to Path (a relative path stays relative).
+    ''' Include (its MIME type from the file's extension), else writes a link to Path (a relative path
+    ''' stays relative).
     ''' </summary>
     Public Function CreateFrame(ByVal MP3 As MP3) As Byte()
         Dim strMIME As String = MIMEType
@@ -267,7 +268,7 @@ Public Class V2APICFrame
             End If
         ElseIf Include Then
             abytPicture = File.ReadAllBytes(IO.Path.Combine(MP3.FI.DirectoryName, Path))
-            If strMIME = "-->" Then strMIME = "image/" & IO.Path.GetExtension(Path).TrimStart("."c).ToLower.Replace("jpg", "jpeg")
+            strMIME = "image/" & IO.Path.GetExtension(Path).TrimStart("."c).ToLower.Replace("jpg", "jpeg")
         Else
             strMIME = "-->"
             abytPicture = Latin1.GetBytes(Path)

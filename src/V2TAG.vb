@@ -72,11 +72,7 @@ Public Class V2TAG
     ''' A deep copy (for undo).
     ''' </summary>
     Public Function Clone() As V2TAG
-        Dim bfm As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
-        Dim ms As New MemoryStream()
-        bfm.Serialize(ms, Me)
-        ms.Position = 0
-        Return CType(bfm.Deserialize(ms), V2TAG)
+        Return CType(DeepCopy(Me), V2TAG)
     End Function
 
     ''' <summary>

@@ -141,7 +141,7 @@ Public Class frmMain
     ''' </summary>
     Private Sub mnuUndo_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuUndo.Click
         If UNDOList.Count = 0 Then Exit Sub
-        For Each entry As Object In CType(UNDOList(UNDOList.Count - 1), ArrayList)
+        For Each entry As V2UndoEntry In CType(UNDOList(UNDOList.Count - 1), ArrayList)
             entry.Undo()
         Next
         UNDOList.RemoveAt(UNDOList.Count - 1)

@@ -18,13 +18,7 @@ Partial Public Class frmTAG2
     Private Sub frmTAG2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MP3 = CType(MainForm.MP3View.FocusedItem.Tag, MP3)
         main.LoadFormSettings(Me)
-        cmbGenre.Items.AddRange(objSettings.Genres.ToArray)
-        cmbCLanguage.Items.AddRange(objSettings.Languages.ToArray)
-        cmbLLanguage.Items.AddRange(objSettings.Languages.ToArray)
-        cmbArtist.Items.AddRange(objSettings.Artists.ToArray)
-        cmbCDescriptor.Items.AddRange(objSettings.CommDescriptors.ToArray)
-        If objSettings.V2Language < cmbCLanguage.Items.Count Then cmbCLanguage.SelectedIndex = objSettings.V2Language
-        cmbLLanguage.SelectedIndex = cmbCLanguage.SelectedIndex
+        main.FillLists(cmbGenre, cmbCLanguage, cmbLLanguage, cmbArtist, cmbCDescriptor)
 
         ' "label: format"; btnGet_Click reads the part after the colon.
         cmbFormat.Items.AddRange(New Object() {"Artist - Title: <A> - <T>", "Track - Artist - Title: <K> - <A> - <T>", "Track. Artist - Title: <K>. <A> - <T>", "Artist - Album - Track - Title: <A> - <B> - <K> - <T>", "Artist\Album\Track - Title: <A>\<B>\<K> - <T>"})
@@ -379,11 +373,6 @@ Partial Public Class frmTAG2
         Frame.PictureType = CByte(Math.Max(cmbPicType.SelectedIndex, 0))
         Frame.Path = txtPicPath.Text
         Frame.Include = chkPicInclude.Checked
-        If Frame.Include Then
-            Frame.MIMEType = "image/" & IO.Path.GetExtension(Frame.Path).TrimStart("."c).ToLower.Replace("jpg", "jpeg")
-        Else
-            Frame.MIMEType = "-->"
-        End If
         If PicList.FocusedItem IsNot Nothing AndAlso IO.Path.GetFullPath(IO.Path.Combine(MP3.FI.DirectoryName, PicList.FocusedItem.SubItems(2).Text)) = IO.Path.GetFullPath(IO.Path.Combine(MP3.FI.DirectoryName, Frame.Path)) Then
             intIndex = PicList.FocusedItem.Index
             alstRemovedAPICFrames.Add(PicList.FocusedItem.Tag)

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Runtime.Serialization.Formatters.Binary
 
 Partial Public Class frmTAG2Multi
     Inherits System.Windows.Forms.Form
@@ -26,13 +25,7 @@ Partial Public Class frmTAG2Multi
     ''' </summary>
     Private Sub frmTAG2Multi_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Main.LoadFormSettings(Me)
-        cmbGenre.Items.AddRange(objSettings.Genres.ToArray)
-        cmbCLanguage.Items.AddRange(objSettings.Languages.ToArray)
-        cmbLLanguage.Items.AddRange(objSettings.Languages.ToArray)
-        cmbArtist.Items.AddRange(objSettings.Artists.ToArray)
-        cmbCDescriptor.Items.AddRange(objSettings.CommDescriptors.ToArray)
-        If objSettings.V2Language < cmbCLanguage.Items.Count Then cmbCLanguage.SelectedIndex = objSettings.V2Language
-        cmbLLanguage.SelectedIndex = cmbCLanguage.SelectedIndex
+        main.FillLists(cmbGenre, cmbCLanguage, cmbLLanguage, cmbArtist, cmbCDescriptor)
         AddToolTips()
         btnItem_Click(TAGV2ButtonItem1, e)
     End Sub
@@ -121,7 +114,7 @@ Partial Public Class frmTAG2Multi
                 vbooChange = True
             End If
             For Each ListItem As ListViewItem In Lists(i, 0).CheckedItems
-                Dim Frame As Object = CopyFrame(ListItem.Tag)
+                Dim Frame As Object = DeepCopy(ListItem.Tag)
                 Select Case Lists(i, 2)
                     Case "APIC"
                         ' A bold row is a path relative to each file's folder.
@@ -150,17 +143,6 @@ Partial Public Class frmTAG2Multi
         End If
     End Sub
 
-
-    ''' <summary>
-    ''' A deep copy of a frame, as V2BinFrame.Clone does.
-    ''' </summary>
-    Private Function CopyFrame(ByVal Frame As Object) As Object
-        Dim bfm As New BinaryFormatter
-        Dim ms As New MemoryStream()
-        bfm.Serialize(ms, Frame)
-        ms.Position = 0
-        Return bfm.Deserialize(ms)
-    End Function
 
     ''' <summary>
     ''' Sets the mask for Format (0 = year, 1 = year-month, 2 = full date) and pads the date from a
@@ -296,11 +278,6 @@ Partial Public Class frmTAG2Multi
         V2APIC.PictureType = CByte(Math.Max(cmbPicType.SelectedIndex, 0))
         V2APIC.Path = txtPicPath.Text
         V2APIC.Include = chkPicInclude.Checked
-        If V2APIC.Include Then
-            V2APIC.MIMEType = "image/" & Path.GetExtension(V2APIC.Path).TrimStart("."c).ToLower.Replace("jpg", "jpeg")
-        Else
-            V2APIC.MIMEType = "-->"
-        End If
         If Not PicList.FocusedItem Is Nothing AndAlso PicList.FocusedItem.SubItems(2).Text = V2APIC.Path Then vintIndex = PicList.FocusedItem.Index
         Dim item As ListViewItem = PutRow(PicList, vintIndex, V2APIC, V2APIC.Descriptor, cmbPicType.Items(V2APIC.PictureType), V2APIC.Path, V2APIC.Include.ToString)
         If chkPicRelativPath.Checked Then item.Font = New Font(PicList.Font, FontStyle.Bold)

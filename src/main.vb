@@ -33,6 +33,20 @@ Public Module main
     End Sub
 
     ''' <summary>
+    ''' Fills a dialog's combo boxes from the settings' lists; the comment language is the one last
+    ''' chosen, and the lyrics language starts the same.
+    ''' </summary>
+    Public Sub FillLists(ByVal cmbGenre As ComboBox, ByVal cmbCLanguage As ComboBox, ByVal cmbLLanguage As ComboBox, ByVal cmbArtist As ComboBox, ByVal cmbCDescriptor As ComboBox)
+        cmbGenre.Items.AddRange(objSettings.Genres.ToArray)
+        cmbCLanguage.Items.AddRange(objSettings.Languages.ToArray)
+        cmbLLanguage.Items.AddRange(objSettings.Languages.ToArray)
+        cmbArtist.Items.AddRange(objSettings.Artists.ToArray)
+        cmbCDescriptor.Items.AddRange(objSettings.CommDescriptors.ToArray)
+        If objSettings.V2Language < cmbCLanguage.Items.Count Then cmbCLanguage.SelectedIndex = objSettings.V2Language
+        cmbLLanguage.SelectedIndex = cmbCLanguage.SelectedIndex
+    End Sub
+
+    ''' <summary>
     ''' The path relative to the folder, e.g. pics/a.jpg or ../a.jpg; a path on another root stays
     ''' absolute.
     ''' </summary>
