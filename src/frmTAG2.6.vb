@@ -147,7 +147,7 @@ Partial Public Class frmTAG2
 
         ' Only .TXT files are offered. The file is loaded as plain text and replaces the current
         ' lyrics, and any load error is shown rather than raised.
-        OpenFileDialog.Filter = "*.TXT|*.TXT"
+        OpenFileDialog.Filter = "*.TXT|*.TXT;*.txt"
         OpenFileDialog.FilterIndex = 1
 
         If OpenFileDialog.ShowDialog() = DialogResult.OK Then

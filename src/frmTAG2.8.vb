@@ -41,6 +41,8 @@ Partial Public Class frmTAG2
         Dim astrParts() As String
         Dim alstGenres As ArrayList = StoredGenres()
 
+        ' A relative picture path (the preview, the relative path box) is relative to this file's folder.
+        Environment.CurrentDirectory = MP3.FI.DirectoryName
         For Each alstRemoved As ArrayList In New ArrayList() {alstRemovedLDCFrames, alstRemovedAPICFrames, alstRemovedPOPMFrames, alstRemovedTXXXFrames, alstRemovedWXXXFrames}
             alstRemoved.Clear()
         Next
@@ -326,8 +328,8 @@ Partial Public Class frmTAG2
         If txtRatingUser.Text = "" Then Exit Sub
         Dim Frame As New V2POPMFrame("POPM")
         Frame.User = txtRatingUser.Text
-        Frame.Rating = CByte(txtRatingRating.Value)
-        Frame.Counter = CLng(txtRatingCounter.Value)
+        Frame.Rating = CByte(FieldValue(txtRatingRating))
+        Frame.Counter = CLng(FieldValue(txtRatingCounter))
         Dim intIndex As Integer = FindRow(RatingList, Frame.User)
         If intIndex >= 0 Then
             alstRemovedPOPMFrames.Add(RatingList.Items(intIndex).Tag)

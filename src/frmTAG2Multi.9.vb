@@ -27,6 +27,7 @@ Partial Public Class frmTAG2Multi
         Main.LoadFormSettings(Me)
         main.FillLists(cmbGenre, cmbCLanguage, cmbLLanguage, cmbArtist, cmbCDescriptor)
         AddToolTips()
+        lblInfoStar.Text = objResources.ResStrings("Placeholders")
         btnItem_Click(TAGV2ButtonItem1, e)
     End Sub
 
@@ -189,7 +190,15 @@ Partial Public Class frmTAG2Multi
     End Sub
 
     Private Sub Select_Leave(ByVal sender As Object, ByVal e As System.EventArgs) _
-    Handles txtRatingRating.Leave, txtRatingCounter.Leave, txtYear.Leave, txtTORY.Leave
+    Handles txtRatingRating.Leave, txtRatingCounter.Leave, txtYear.Leave, txtTORY.Leave, TXXXList.Leave, _
+    WXXXList.Leave, cmbArtist.Leave, cmbCDescriptor.Leave, cmbGenre.Leave, txtArtistURL.Leave, txtAudioFileURL.Leave, _
+    txtAudioSRCURL.Leave, txtBPM.Leave, txtBand.Leave, txtCOMMInfURL.Leave, txtComposer.Leave, txtConductor.Leave, _
+    txtContent.Leave, txtCopyInfURL.Leave, txtCopyright.Leave, txtEncoded.Leave, txtINetRadioURL.Leave, _
+    txtInvFunction.Leave, txtInvPerson.Leave, txtLyWriter.Leave, txtModified.Leave, txtMusicianInst.Leave, _
+    txtMusicianName.Leave, txtOAlbum.Leave, txtOArtist.Leave, txtOFilename.Leave, txtOLyWriter.Leave, _
+    txtOOwner.Leave, txtPOS1.Leave, txtPOS2.Leave, txtPayURL.Leave, txtPubURL.Leave, txtPublisher.Leave, _
+    txtRatingUser.Leave, txtSortAlbum.Leave, txtSortArtist.Leave, txtSortTitle.Leave, txtSubTitle.Leave, _
+    txtTXXXContent.Leave, txtTXXXDesc.Leave, txtTrack1.Leave, txtTrack2.Leave, txtWXXXContent.Leave, txtWXXXDesc.Leave
         ' Rating and play counter fields are never left empty; an empty value becomes 0.
         If (sender Is txtRatingCounter) Or (sender Is txtRatingRating) Then
             If sender.Text = "" Then sender.Text = "0"
@@ -209,7 +218,8 @@ Partial Public Class frmTAG2Multi
     txtTXXXContent.Enter, txtTXXXDesc.Enter, cmbGenre.Enter, cmbArtist.Enter, txtSortArtist.Enter, _
     txtSortTitle.Enter, txtSortAlbum.Enter, txtLyWriter.Enter, txtEncoded.Enter, txtPublisher.Enter, _
     txtCopyright.Enter, txtInvPerson.Enter, txtInvFunction.Enter, txtMusicianName.Enter, txtMusicianInst.Enter, _
-    txtBPM.Enter, txtYear.Enter, txtTORY.Enter, cmbCDescriptor.Enter
+    txtBPM.Enter, txtYear.Enter, txtTORY.Enter, cmbCDescriptor.Enter, txtTrack1.Enter, txtTrack2.Enter, _
+    txtPOS1.Enter, txtPOS2.Enter
         sender.Select(0, sender.Text.Length)
     End Sub
 
@@ -255,7 +265,7 @@ Partial Public Class frmTAG2Multi
     End Sub
 
     Private Sub btnLyricsFile_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnLyricsFile.Click
-        OpenFileDialog.Filter = "*.TXT|*.TXT"
+        OpenFileDialog.Filter = "*.TXT|*.TXT;*.txt"
         OpenFileDialog.FilterIndex = 1
         If OpenFileDialog.ShowDialog() = DialogResult.OK Then
             Try
@@ -285,7 +295,7 @@ Partial Public Class frmTAG2Multi
     End Sub
 
     Private Sub btnGetPic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetPic.Click
-        OpenFileDialog.Filter = "*.BMP;*.JPG;*.GIF;*.PNG;*.ICO|*.BMP;*.JPG;*.GIF;*.PNG;*.ICO"
+        OpenFileDialog.Filter = "*.BMP;*.JPG;*.GIF;*.PNG;*.ICO|*.BMP;*.JPG;*.GIF;*.PNG;*.ICO;*.bmp;*.jpg;*.gif;*.png;*.ico"
         OpenFileDialog.FilterIndex = 1
         Try
             APICView.Image = Nothing
@@ -326,8 +336,8 @@ Partial Public Class frmTAG2Multi
         If txtRatingUser.Text = "" Then Exit Sub
         Dim V2POPM As New V2POPMFrame("POPM")
         V2POPM.User = txtRatingUser.Text
-        V2POPM.Rating = CByte(txtRatingRating.Value)
-        V2POPM.Counter = CLng(txtRatingCounter.Value)
+        V2POPM.Rating = CByte(FieldValue(txtRatingRating))
+        V2POPM.Counter = CLng(FieldValue(txtRatingCounter))
         PutRow(RatingList, FindRow(RatingList, V2POPM.User), V2POPM, V2POPM.User, V2POPM.Rating.ToString, V2POPM.Counter.ToString)
     End Sub
 

@@ -68,6 +68,14 @@ Public Module main
     End Function
 
     ''' <summary>
+    ''' The number the field shows, kept within its Minimum and Maximum. Mono's NumericUpDown can
+    ''' keep the old Value after a number typed as one key.
+    ''' </summary>
+    Public Function FieldValue(ByVal Field As NumericUpDown) As Decimal
+        Return Math.Min(Math.Max(CDec(Val(Field.Text)), Field.Minimum), Field.Maximum)
+    End Function
+
+    ''' <summary>
     ''' The row whose first column is Key (and third column Language, when given), or -1.
     ''' </summary>
     Public Function FindRow(ByVal List As ListView, ByVal Key As String, Optional ByVal Language As String = Nothing) As Integer

@@ -84,6 +84,19 @@ Public Class FrmTAG2MultiTests
     End Sub
 
     <Fact>
+    Public Sub TrackNumberIsSelectedOnEnterAndThePlaceholdersAreListed()
+        Dim strFolder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Using frm As frmMain = MakeMain(strFolder), dlg As New frmTAG2Multi(frm)
+            dlg.Show()
+            Assert.Contains("<K>", dlg.lblInfoStar.Text)
+            dlg.txtTrack1.Text = "12"
+            GetType(Control).GetMethod("OnEnter", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dlg.txtTrack1, New Object() {EventArgs.Empty})
+            Assert.Equal(2, dlg.txtTrack1.SelectionLength)
+        End Using
+        Directory.Delete(strFolder, True)
+    End Sub
+
+    <Fact>
     Public Sub RemoveAllExistingCommentsFirstLeavesOnlyTheNewComment()
         Dim strFolder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Using frm As frmMain = MakeMain(strFolder)

@@ -131,6 +131,47 @@ Public Class FrmTAG2Tests
     End Sub
 
     <Fact>
+    Public Sub RelativePictureIsTakenFromTheMP3sFolder()
+        Dim strFile As String = MakeFile("a.mp3", "Title")
+        Dim strPicture As String = Path.Combine(Path.GetDirectoryName(strFile), "red.png")
+        Using bmp As New Drawing.Bitmap(4, 4)
+            bmp.Save(strPicture, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Using frm As New frmMain, dlg As frmTAG2 = OpenDialog(frm, strFile)
+            ' As a picture chosen with Get new picture.
+            ClickItem(dlg.TAGV2ButtonItem6)
+            dlg.txtPicPath.Text = strPicture
+            dlg.chkPicRelativPath.Checked = True
+            Assert.Equal("red.png", dlg.txtPicPath.Text)
+            dlg.btnAddPicture.Enabled = True
+            dlg.btnAddPicture.PerformClick()
+            dlg.chkPicRelativPath.Checked = False
+            Assert.Equal(strPicture, dlg.txtPicPath.Text)
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dlg.PicList, New Object() {EventArgs.Empty})
+            Assert.Equal("red.png", dlg.txtPicPath.Text)
+            Assert.NotNull(dlg.APICView.Image)
+            dlg.btnAddPicture.PerformClick()
+            Assert.Equal(1, dlg.PicList.Items.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RatingTakesTheNumbersTheFieldsShow()
+        Using frm As New frmMain, dlg As frmTAG2 = OpenDialog(frm, MakeFile("a.mp3", "Title"))
+            ClickItem(dlg.TAGV2ButtonItem8)
+            dlg.txtRatingUser.Text = "a@b.c"
+            dlg.txtRatingRating.Value = 0
+            dlg.txtRatingRating.Text = "300"
+            dlg.txtRatingCounter.Text = "3"
+            dlg.btnAddRating.PerformClick()
+            dlg.btnOK.PerformClick()
+            Dim POPM As V2POPMFrame = FocusedMP3(frm).V2TAG.GetFrame("POPM")
+            Assert.Equal(CByte(255), POPM.Rating)
+            Assert.Equal(3L, POPM.Counter)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub FormatReplaceCheckAnswers()
         Assert.Equal(FormatReplaceFeedback.ValidFormat, FormatReplaceCheck("<B>\<K> - <T>", FormatReplace.TAG))
         Assert.Equal(FormatReplaceFeedback.InvalidFormat, FormatReplaceCheck("Artist - Title", FormatReplace.TAG))
