@@ -9,6 +9,10 @@ Public Module Declarations
     ''' Undo steps, each an ArrayList of entries that put an earlier tag back.
     ''' </summary>
     Public UNDOList As New ArrayList
+    ''' <summary>
+    ''' The picture files Get new picture offers, in upper and lower case.
+    ''' </summary>
+    Public Const PictureFilter As String = "*.BMP;*.JPG;*.GIF;*.PNG;*.ICO|*.BMP;*.JPG;*.GIF;*.PNG;*.ICO;*.bmp;*.jpg;*.gif;*.png;*.ico"
 
     ''' <summary>
     ''' What a format's placeholders stand for: TAG = the fields of a tag.

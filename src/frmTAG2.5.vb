@@ -517,7 +517,7 @@ Partial Public Class frmTAG2
     End Sub
     Private Sub btnGetPic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetPic.Click
         ' The filter has a single entry, so index 1, which is one-based, selects it.
-        OpenFileDialog.Filter = "*.BMP;*.JPG;*.GIF;*.PNG;*.ICO|*.BMP;*.JPG;*.GIF;*.PNG;*.ICO;*.bmp;*.jpg;*.gif;*.png;*.ico"
+        OpenFileDialog.Filter = PictureFilter
         OpenFileDialog.FilterIndex = 1
         Try
             APICView.Image = Nothing

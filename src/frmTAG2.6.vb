@@ -145,18 +145,7 @@ Partial Public Class frmTAG2
     Private Sub btnLyricsFile_Click(ByVal sender As Object, ByVal e As System.EventArgs) _
     Handles btnLyricsFile.Click
 
-        ' Only .TXT files are offered. The file is loaded as plain text and replaces the current
-        ' lyrics, and any load error is shown rather than raised.
-        OpenFileDialog.Filter = "*.TXT|*.TXT;*.txt"
-        OpenFileDialog.FilterIndex = 1
-
-        If OpenFileDialog.ShowDialog() = DialogResult.OK Then
-            Try
-                txtLyrics.LoadFile(OpenFileDialog.FileName, RichTextBoxStreamType.PlainText)
-            Catch ex As Exception
-                MsgBox(ex.Message)
-            End Try
-        End If
+        main.LoadLyricsFile(OpenFileDialog, txtLyrics)
 
     End Sub
 

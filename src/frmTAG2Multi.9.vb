@@ -265,15 +265,7 @@ Partial Public Class frmTAG2Multi
     End Sub
 
     Private Sub btnLyricsFile_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnLyricsFile.Click
-        OpenFileDialog.Filter = "*.TXT|*.TXT;*.txt"
-        OpenFileDialog.FilterIndex = 1
-        If OpenFileDialog.ShowDialog() = DialogResult.OK Then
-            Try
-                txtLyrics.LoadFile(OpenFileDialog.FileName, RichTextBoxStreamType.PlainText)
-            Catch ex As Exception
-                MsgBox(ex.Message)
-            End Try
-        End If
+        main.LoadLyricsFile(OpenFileDialog, txtLyrics)
     End Sub
 
     ''' <summary>
@@ -295,7 +287,7 @@ Partial Public Class frmTAG2Multi
     End Sub
 
     Private Sub btnGetPic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetPic.Click
-        OpenFileDialog.Filter = "*.BMP;*.JPG;*.GIF;*.PNG;*.ICO|*.BMP;*.JPG;*.GIF;*.PNG;*.ICO;*.bmp;*.jpg;*.gif;*.png;*.ico"
+        OpenFileDialog.Filter = PictureFilter
         OpenFileDialog.FilterIndex = 1
         Try
             APICView.Image = Nothing

@@ -68,6 +68,23 @@ Public Module main
     End Function
 
     ''' <summary>
+    ''' Only text files are offered. The file is loaded as plain text and replaces the current
+    ''' lyrics, and any load error is shown rather than raised.
+    ''' </summary>
+    Public Sub LoadLyricsFile(ByVal OpenFileDialog As OpenFileDialog, ByVal txtLyrics As RichTextBox)
+        OpenFileDialog.Filter = "*.TXT|*.TXT;*.txt"
+        OpenFileDialog.FilterIndex = 1
+
+        If OpenFileDialog.ShowDialog() = DialogResult.OK Then
+            Try
+                txtLyrics.LoadFile(OpenFileDialog.FileName, RichTextBoxStreamType.PlainText)
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
+        End If
+    End Sub
+
+    ''' <summary>
     ''' The number the field shows, kept within its Minimum and Maximum. Mono's NumericUpDown can
     ''' keep the old Value after a number typed as one key.
     ''' </summary>
