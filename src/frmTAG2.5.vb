@@ -462,8 +462,12 @@ Partial Public Class frmTAG2
                 ' the image is shown; it is closed on the next selection, on a new picture, or
                 ' when the dialog closes.
                 PicMStream = New IO.MemoryStream(picbytes)
-                APICView.Image = Image.FromStream(PicMStream)
                 MP3.Close()
+                Try
+                    APICView.Image = Image.FromStream(PicMStream)
+                Catch ex As Exception
+
+                End Try
             Else
                 Dim picbytes() As Byte
                 Dim MP3 As IO.FileStream = New IO.FileStream(oCAPIC.TempPath, FileMode.Open, FileAccess.Read)
@@ -471,21 +475,29 @@ Partial Public Class frmTAG2
                 ReDim picbytes(0 To (MP3.Length - 1))
                 MP3.Read(picbytes, 0, picbytes.Length)
                 PicMStream = New IO.MemoryStream(picbytes)
-                APICView.Image = Image.FromStream(PicMStream)
                 MP3.Close()
+                Try
+                    APICView.Image = Image.FromStream(PicMStream)
+                Catch ex As Exception
+
+                End Try
             End If
             btnAddPicture.Enabled = False
             btnExPic.Enabled = True
         Else
-            If IO.File.Exists(txtPicPath.Text) Then
+            If IO.File.Exists(IO.Path.Combine(MP3.FI.DirectoryName, txtPicPath.Text)) Then
                 Dim picbytes() As Byte
-                Dim MP3 As IO.FileStream = New IO.FileStream(txtPicPath.Text, FileMode.Open, FileAccess.Read)
+                Dim MP3 As IO.FileStream = New IO.FileStream(IO.Path.Combine(Me.MP3.FI.DirectoryName, txtPicPath.Text), FileMode.Open, FileAccess.Read)
                 MP3.Seek(0, SeekOrigin.Begin)
                 ReDim picbytes(0 To (MP3.Length - 1))
                 MP3.Read(picbytes, 0, picbytes.Length)
                 PicMStream = New IO.MemoryStream(picbytes)
-                APICView.Image = Image.FromStream(PicMStream)
                 MP3.Close()
+                Try
+                    APICView.Image = Image.FromStream(PicMStream)
+                Catch ex As Exception
+
+                End Try
             Else
                 ' A missing external file only loses the preview; the entry stays in the list.
                 APICView.Image = Nothing
@@ -584,7 +596,7 @@ Partial Public Class frmTAG2
                 chkPicInclude.Checked = False
                 txtPicPath.Text = main.GetRelativePath(System.IO.Path.GetDirectoryName(Me.MP3.FI.FullName), txtPicPath.Text)
             Else
-                txtPicPath.Text = System.IO.Path.GetFullPath(txtPicPath.Text)
+                txtPicPath.Text = System.IO.Path.GetFullPath(System.IO.Path.Combine(Me.MP3.FI.DirectoryName, txtPicPath.Text))
             End If
         Catch ex As Exception
 

@@ -86,7 +86,7 @@ Partial Public Class frmTAG2
 
             Else
                 ' the data is to be extracted from the mp3 file
-                fstream = New FileStream(MP3.FI.FullName, FileMode.Open)
+                fstream = New FileStream(MP3.FI.FullName, FileMode.Open, FileAccess.Read)
 
                 ' DataStart and DataLength locate the picture bytes inside the MP3. For example,
                 ' DataStart 100 and DataLength 5000 read bytes 100 to 5099.

@@ -41,8 +41,6 @@ Partial Public Class frmTAG2
         Dim astrParts() As String
         Dim alstGenres As ArrayList = StoredGenres()
 
-        ' A relative picture path (the preview, the relative path box) is relative to this file's folder.
-        Environment.CurrentDirectory = MP3.FI.DirectoryName
         For Each alstRemoved As ArrayList In New ArrayList() {alstRemovedLDCFrames, alstRemovedAPICFrames, alstRemovedPOPMFrames, alstRemovedTXXXFrames, alstRemovedWXXXFrames}
             alstRemoved.Clear()
         Next

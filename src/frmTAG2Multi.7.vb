@@ -567,8 +567,11 @@ Partial Public Class frmTAG2Multi
                 Dim bBytes(PicFile.Length - 1) As Byte
                 PicFile.Read(bBytes, 0, bBytes.Length)
                 PicMStream = New MemoryStream(bBytes)
-                APICView.Image = Image.FromStream(PicMStream)
                 PicFile.Close()
+                Try
+                    APICView.Image = Image.FromStream(PicMStream)
+                Catch ex As Exception
+                End Try
             Else
                 APICView.Image = Nothing
             End If

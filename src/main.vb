@@ -48,11 +48,11 @@ Public Module main
 
     ''' <summary>
     ''' The path relative to the folder, e.g. pics/a.jpg or ../a.jpg; a path on another root stays
-    ''' absolute.
+    ''' absolute. A path that is already relative is taken as relative to the folder.
     ''' </summary>
     Public Function GetRelativePath(ByVal strFolder As String, ByVal strPath As String) As String
         Dim chrSep As Char = Path.DirectorySeparatorChar
-        Dim strFull As String = Path.GetFullPath(strPath)
+        Dim strFull As String = Path.GetFullPath(Path.Combine(strFolder, strPath))
         If Path.GetPathRoot(Path.GetFullPath(strFolder)) <> Path.GetPathRoot(strFull) Then Return strFull
         Dim astrFolder() As String = Path.GetFullPath(strFolder).TrimEnd(chrSep).Split(chrSep)
         Dim astrPath() As String = strFull.Split(chrSep)

@@ -97,6 +97,22 @@ Public Class FrmTAG2MultiTests
     End Sub
 
     <Fact>
+    Public Sub PictureThatIsNoImageShowsNoPreview()
+        Dim strFolder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Using frm As frmMain = MakeMain(strFolder), dlg As New frmTAG2Multi(frm)
+            dlg.Show()
+            FrmTAG2Tests.ClickItem(dlg.TAGV2ButtonItem6)
+            dlg.txtPicPath.Text = Path.Combine(strFolder, "One.mp3")
+            dlg.btnAddPicture.Enabled = True
+            dlg.btnAddPicture.PerformClick()
+            FrmTAG2Tests.ClickList(dlg.PicList)
+            Assert.Null(dlg.APICView.Image)
+            Assert.True(dlg.btnAddPicture.Enabled)
+        End Using
+        Directory.Delete(strFolder, True)
+    End Sub
+
+    <Fact>
     Public Sub RemoveAllExistingCommentsFirstLeavesOnlyTheNewComment()
         Dim strFolder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Using frm As frmMain = MakeMain(strFolder)

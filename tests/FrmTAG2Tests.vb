@@ -50,7 +50,7 @@ Public Class FrmTAG2Tests
     ''' <summary>
     ''' The side bar's links raise Click only from the screen; this raises it as a click there does.
     ''' </summary>
-    Private Shared Sub ClickItem(ByVal item As DevComponents.DotNetBar.ButtonItem)
+    Friend Shared Sub ClickItem(ByVal item As DevComponents.DotNetBar.ButtonItem)
         GetType(DevComponents.DotNetBar.ButtonItem).GetMethod("RaiseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item, Nothing)
     End Sub
 
@@ -137,6 +137,8 @@ Public Class FrmTAG2Tests
         Using bmp As New Drawing.Bitmap(4, 4)
             bmp.Save(strPicture, Drawing.Imaging.ImageFormat.Png)
         End Using
+        ' As a start from another folder, or an open-file dialog there, leaves the working directory.
+        Environment.CurrentDirectory = Path.GetTempPath()
         Using frm As New frmMain, dlg As frmTAG2 = OpenDialog(frm, strFile)
             ' As a picture chosen with Get new picture.
             ClickItem(dlg.TAGV2ButtonItem6)
@@ -147,12 +149,56 @@ Public Class FrmTAG2Tests
             dlg.btnAddPicture.PerformClick()
             dlg.chkPicRelativPath.Checked = False
             Assert.Equal(strPicture, dlg.txtPicPath.Text)
-            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dlg.PicList, New Object() {EventArgs.Empty})
+            ClickList(dlg.PicList)
             Assert.Equal("red.png", dlg.txtPicPath.Text)
             Assert.NotNull(dlg.APICView.Image)
             dlg.btnAddPicture.PerformClick()
             Assert.Equal(1, dlg.PicList.Items.Count)
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' An embedded and an outside picture file that are no pictures show no preview, and the embedded one is
+    ''' extracted while another program has the MP3 open for reading.
+    ''' </summary>
+    <Fact>
+    Public Sub PictureThatIsNoImageShowsNoPreviewAndIsExtractedFromAnOpenMP3()
+        Dim strFile As String = MakeFile("a.mp3", "Title")
+        Dim strNoImage As String = Path.Combine(Path.GetDirectoryName(strFile), "no.png")
+        File.WriteAllText(strNoImage, "no picture")
+        Dim MP3 As New MP3(strFile)
+        Dim Included As New V2APICFrame
+        Included.Path = strNoImage
+        Included.Include = True
+        MP3.V2TAG.AddFrame(Included)
+        MP3.Save()
+        Using frm As New frmMain, dlg As frmTAG2 = OpenDialog(frm, strFile)
+            ClickItem(dlg.TAGV2ButtonItem6)
+            dlg.txtPicPath.Text = strNoImage
+            dlg.btnAddPicture.Enabled = True
+            dlg.btnAddPicture.PerformClick()
+            For Each item As ListViewItem In New ListViewItem() {dlg.PicList.Items(1), dlg.PicList.Items(0)}
+                item.Focused = True
+                ClickList(dlg.PicList)
+                Assert.Null(dlg.APICView.Image)
+            Next
+            Using Other As New FileStream(strFile, FileMode.Open, FileAccess.Read, FileShare.Read), tmrCancel As New Timer
+                ' Cancels the save dialog once it is shown.
+                AddHandler tmrCancel.Tick, Sub()
+                                               tmrCancel.Stop()
+                                               For Each f As Form In Application.OpenForms
+                                                   If f.Modal Then f.DialogResult = DialogResult.Cancel : Exit For
+                                               Next
+                                           End Sub
+                tmrCancel.Start()
+                dlg.btnExPic.PerformClick()
+            End Using
+            Assert.False(dlg.btnExPic.Enabled)
+        End Using
+    End Sub
+
+    Friend Shared Sub ClickList(ByVal list As ListView)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list, New Object() {EventArgs.Empty})
     End Sub
 
     <Fact>
