@@ -90,7 +90,7 @@ Public Class V2FrameHeader
             bytFormat = CByte(If(FCompressed, &H80, 0) Or If(FEncrypted, &H40, 0) Or If(mintGroup < 0, 0, &H20))
         End If
         Return JoinBytes(Latin1.GetBytes(FID), SetInteger(abytInfo.Length + intLength, blnV4), _
-                         New Byte() {If(blnV4, CByte(mbytStatus >> 1), mbytStatus), bytFormat}, abytInfo)
+                         New Byte() {If(blnV4, mbytStatus >> 1, mbytStatus), bytFormat}, abytInfo)
     End Function
 
     ''' <summary>

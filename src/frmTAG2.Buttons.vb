@@ -109,43 +109,43 @@ Partial Public Class frmTAG2
         Me.panUser.Enabled = False
 
         Select Case sender.Name
-            Case CType("TAGV2ButtonItem1", String)
+            Case "TAGV2ButtonItem1"
                 Me.panMain.Visible = True
                 Me.panMain.Enabled = True
                 Me.panMain.Dock = DockStyle.Fill
-            Case CType("TAGV2ButtonItem2", String)
+            Case "TAGV2ButtonItem2"
                 Me.panDetail.Visible = True
                 Me.panDetail.Enabled = True
                 Me.panDetail.Dock = DockStyle.Fill
-            Case CType("TAGV2ButtonItem3", String)
+            Case "TAGV2ButtonItem3"
                 Me.panOriginal.Visible = True
                 Me.panOriginal.Enabled = True
                 Me.panOriginal.Dock = DockStyle.Fill
-            Case CType("TAGV2ButtonItem4", String)
+            Case "TAGV2ButtonItem4"
                 Me.panInvolved.Visible = True
                 Me.panInvolved.Enabled = True
                 Me.panInvolved.Dock = DockStyle.Fill
-            Case CType("TAGV2ButtonItem5", String)
+            Case "TAGV2ButtonItem5"
                 Me.panWeb.Visible = True
                 Me.panWeb.Enabled = True
                 Me.panWeb.Dock = DockStyle.Fill
-            Case CType("TAGV2ButtonItem6", String)
+            Case "TAGV2ButtonItem6"
                 Me.panPic.Visible = True
                 Me.panPic.Enabled = True
                 Me.panPic.Dock = DockStyle.Fill
-            Case CType("TAGV2ButtonItem7", String)
+            Case "TAGV2ButtonItem7"
                 Me.panLyrics.Visible = True
                 Me.panLyrics.Enabled = True
                 Me.panLyrics.Dock = DockStyle.Fill
-            Case CType("TAGV2ButtonItem8", String)
+            Case "TAGV2ButtonItem8"
                 Me.panRating.Visible = True
                 Me.panRating.Enabled = True
                 Me.panRating.Dock = DockStyle.Fill
-            Case CType("TAGV2ButtonItem9", String)
+            Case "TAGV2ButtonItem9"
                 Me.panUser.Visible = True
                 Me.panUser.Enabled = True
                 Me.panUser.Dock = DockStyle.Fill
-            Case CType("TAGV2ButtonItem10", String)
+            Case "TAGV2ButtonItem10"
                 Me.panNot.Visible = True
                 Me.panNot.Enabled = True
                 Me.panNot.Dock = DockStyle.Fill
@@ -266,8 +266,8 @@ Partial Public Class frmTAG2
     Private Sub btnAddGenre_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddGenre.Click
         ' Only spaces are trimmed. Empty names and exact duplicates are ignored, and the combo box
         ' is cleared only after an add.
-        If GenreList.Items.Contains(cmbGenre.Text.Trim(CChar(" "))) = False And cmbGenre.Text.Trim(CChar(" ")) <> "" Then
-            GenreList.Items.Add(cmbGenre.Text.Trim(CChar(" ")))
+        If GenreList.Items.Contains(cmbGenre.Text.Trim(" "c)) = False And cmbGenre.Text.Trim(" "c) <> "" Then
+            GenreList.Items.Add(cmbGenre.Text.Trim(" "c))
             cmbGenre.Text = ""
         End If
     End Sub
@@ -512,7 +512,7 @@ Partial Public Class frmTAG2
         txtRatingUser.Text = RatingList.FocusedItem.Text
         ' CByte limits the rating to 0 to 255 and throws on anything outside it. Val turns text
         ' that is not a number into 0.
-        txtRatingRating.Value = CInt(CByte(Val(RatingList.FocusedItem.SubItems(1).Text)))
+        txtRatingRating.Value = CByte(Val(RatingList.FocusedItem.SubItems(1).Text))
         txtRatingCounter.Value = CInt(Val(RatingList.FocusedItem.SubItems(2).Text))
     End Sub
     Private Sub TXXXList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TXXXList.Click

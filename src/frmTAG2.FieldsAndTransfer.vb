@@ -428,7 +428,7 @@ Partial Public Class frmTAG2
 
         ' A version 1 year of 0 means no year. Otherwise the year is padded to four digits and
         ' given a first-of-January date, so 999 becomes 0999-01-01.
-        If MP3.V1TAG.Year <> 0 Then txtYear.Text = MP3.V1TAG.Year.ToString().Trim(CChar(" ")).PadLeft(4, "0") & "-01-01"
+        If MP3.V1TAG.Year <> 0 Then txtYear.Text = MP3.V1TAG.Year.ToString().Trim(" "c).PadLeft(4, "0") & "-01-01"
 
     End Sub
 
@@ -521,8 +521,8 @@ Partial Public Class frmTAG2
 
         ' The format text is reduced to the part after the first colon, with leading spaces and
         ' one leading backslash removed, so "label: \pattern" becomes "pattern".
-        strFormat = cmbFormat.Text.TrimStart(CChar(" "))
-        If strFormat.IndexOf(":") >= 0 Then strFormat = strFormat.Substring(strFormat.IndexOf(":") + 1).TrimStart(CChar(" "))
+        strFormat = cmbFormat.Text.TrimStart(" "c)
+        If strFormat.IndexOf(":") >= 0 Then strFormat = strFormat.Substring(strFormat.IndexOf(":") + 1).TrimStart(" "c)
         If strFormat.StartsWith("\") Then strFormat = strFormat.Substring(1)
 
         Select Case FormatReplaceCheck(strFormat, FormatReplace.TAG)

@@ -817,7 +817,7 @@ Partial Public Class frmTAG2Multi
         '
         'txtTORY
         '
-        Me.txtTORY.Flags = CType(0, Long)
+        Me.txtTORY.Flags = 0
         Me.txtTORY.Location = New System.Drawing.Point(168, 126)
         Me.txtTORY.Mask = "####-##-##"
         Me.txtTORY.Name = "txtTORY"

@@ -220,7 +220,7 @@ Partial Public Class frmTAG2Multi
         Me.Panel1.TabIndex = 1
         Me.txtPOS2.AllowNegative = False
         Me.txtPOS2.DigitsInGroup = 0
-        CType(Me.txtPOS2, AMS.TextBox.TextBox).Flags = &H10000
+        Me.txtPOS2.Flags = &H10000
         Me.txtPOS2.Location = New System.Drawing.Point(560, 102)
         Me.txtPOS2.MaxDecimalPlaces = 0
         Me.txtPOS2.MaxLength = 6
@@ -233,7 +233,7 @@ Partial Public Class frmTAG2Multi
         Me.txtPOS2.TabIndex = 26
         Me.txtPOS1.AllowNegative = False
         Me.txtPOS1.DigitsInGroup = 0
-        CType(Me.txtPOS1, AMS.TextBox.TextBox).Flags = &H10000
+        Me.txtPOS1.Flags = &H10000
         Me.txtPOS1.Location = New System.Drawing.Point(472, 102)
         Me.txtPOS1.MaxDecimalPlaces = 0
         Me.txtPOS1.MaxLength = 6
@@ -246,7 +246,7 @@ Partial Public Class frmTAG2Multi
         Me.txtPOS1.TabIndex = 25
         Me.txtTrack2.AllowNegative = False
         Me.txtTrack2.DigitsInGroup = 0
-        CType(Me.txtTrack2, AMS.TextBox.TextBox).Flags = &H10000
+        Me.txtTrack2.Flags = &H10000
         Me.txtTrack2.Location = New System.Drawing.Point(224, 102)
         Me.txtTrack2.MaxDecimalPlaces = 0
         Me.txtTrack2.MaxLength = 6
@@ -259,7 +259,7 @@ Partial Public Class frmTAG2Multi
         Me.txtTrack2.TabIndex = 23
         Me.txtTrack1.AllowNegative = False
         Me.txtTrack1.DigitsInGroup = 0
-        CType(Me.txtTrack1, AMS.TextBox.TextBox).Flags = &H10000
+        Me.txtTrack1.Flags = &H10000
         Me.txtTrack1.Location = New System.Drawing.Point(136, 102)
         Me.txtTrack1.MaxDecimalPlaces = 0
         Me.txtTrack1.MaxLength = 6
@@ -270,7 +270,7 @@ Partial Public Class frmTAG2Multi
         Me.txtTrack1.RangeMin = 0
         Me.txtTrack1.Size = New System.Drawing.Size(64, 20)
         Me.txtTrack1.TabIndex = 22
-        CType(Me.txtYear, AMS.TextBox.TextBox).Flags = 0
+        Me.txtYear.Flags = 0
         Me.txtYear.Location = New System.Drawing.Point(136, 78)
         Me.txtYear.Mask = "####-##-##"
         Me.txtYear.Name = "txtYear"
@@ -278,7 +278,7 @@ Partial Public Class frmTAG2Multi
         Me.txtYear.TabIndex = 14
         Me.txtBPM.AllowNegative = False
         Me.txtBPM.DigitsInGroup = 0
-        CType(Me.txtBPM, AMS.TextBox.TextBox).Flags = &H10000
+        Me.txtBPM.Flags = &H10000
         Me.txtBPM.Location = New System.Drawing.Point(472, 80)
         Me.txtBPM.MaxDecimalPlaces = 0
         Me.txtBPM.MaxLength = 3
