@@ -14,8 +14,8 @@ Partial Public Class frmTAG2
         txtAlbum.Text = ""
         txtTrack1.Text = ""
         txtTrack2.Text = ""
-        txtPos1.Text = ""
-        txtPos2.Text = ""
+        txtPOS1.Text = ""
+        txtPOS2.Text = ""
         txtBPM.Text = ""
         txtTLEN.Text = ""
         txtBand.Text = ""
@@ -360,14 +360,14 @@ Partial Public Class frmTAG2
     End Sub
     Private Sub btnMoveGenre_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMoveGenre.Click
         ' A copy is put at the top and the old entry, now shifted down by one, is removed. With
-        ' index 2 selected the copy goes to 0 and the old entry sits at 3, which is count + 1.
+        ' index 2 selected the copy goes to 0 and the old entry sits at 3, which is vintIndex + 1.
         ' With index 0 the copy is added and the original at 1 is removed, leaving the list as it
         ' was.
         If GenreList.SelectedIndex >= 0 Then
-            Dim str As String = CStr(GenreList.SelectedItem)
-            Dim count As Integer = GenreList.SelectedIndex
-            GenreList.Items.Insert(0, str)
-            GenreList.Items.RemoveAt(count + 1)
+            Dim vstrItem As String = CStr(GenreList.SelectedItem)
+            Dim vintIndex As Integer = GenreList.SelectedIndex
+            GenreList.Items.Insert(0, vstrItem)
+            GenreList.Items.RemoveAt(vintIndex + 1)
         End If
     End Sub
     Private Sub btnMoveComment_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMoveComment.Click
@@ -448,21 +448,19 @@ Partial Public Class frmTAG2
         End Try
 
         ' The picture is stored in the file itself. With no TempPath its bytes are read from the
-        ' file at DataStart for DataLength bytes; otherwise the whole TempPath file holds it. The
-        ' local MP3 is a file stream and hides the MP3 member, so the member is reached through
-        ' Me.MP3.
+        ' file at DataStart for DataLength bytes; otherwise the whole TempPath file holds it.
         If txtPicPath.Text = MP3.FI.FullName Then
             If oCAPIC.TempPath = "" Then
                 Dim picbytes() As Byte
-                Dim MP3 As IO.FileStream = New IO.FileStream(Me.MP3.FI.FullName, FileMode.Open, FileAccess.Read)
-                MP3.Seek(oCAPIC.DataStart, SeekOrigin.Begin)
+                Dim PicFile As IO.FileStream = New IO.FileStream(Me.MP3.FI.FullName, FileMode.Open, FileAccess.Read)
+                PicFile.Seek(oCAPIC.DataStart, SeekOrigin.Begin)
                 ReDim picbytes(0 To (oCAPIC.DataLength - 1))
-                MP3.Read(picbytes, 0, oCAPIC.DataLength)
+                PicFile.Read(picbytes, 0, oCAPIC.DataLength)
                 ' PicMStream is left open because Image.FromStream needs its stream for as long as
                 ' the image is shown; it is closed on the next selection, on a new picture, or
                 ' when the dialog closes.
                 PicMStream = New IO.MemoryStream(picbytes)
-                MP3.Close()
+                PicFile.Close()
                 Try
                     APICView.Image = Image.FromStream(PicMStream)
                 Catch ex As Exception
@@ -470,12 +468,12 @@ Partial Public Class frmTAG2
                 End Try
             Else
                 Dim picbytes() As Byte
-                Dim MP3 As IO.FileStream = New IO.FileStream(oCAPIC.TempPath, FileMode.Open, FileAccess.Read)
-                MP3.Seek(0, SeekOrigin.Begin)
-                ReDim picbytes(0 To (MP3.Length - 1))
-                MP3.Read(picbytes, 0, picbytes.Length)
+                Dim PicFile As IO.FileStream = New IO.FileStream(oCAPIC.TempPath, FileMode.Open, FileAccess.Read)
+                PicFile.Seek(0, SeekOrigin.Begin)
+                ReDim picbytes(0 To (PicFile.Length - 1))
+                PicFile.Read(picbytes, 0, picbytes.Length)
                 PicMStream = New IO.MemoryStream(picbytes)
-                MP3.Close()
+                PicFile.Close()
                 Try
                     APICView.Image = Image.FromStream(PicMStream)
                 Catch ex As Exception
@@ -487,12 +485,12 @@ Partial Public Class frmTAG2
         Else
             If IO.File.Exists(IO.Path.Combine(MP3.FI.DirectoryName, txtPicPath.Text)) Then
                 Dim picbytes() As Byte
-                Dim MP3 As IO.FileStream = New IO.FileStream(IO.Path.Combine(Me.MP3.FI.DirectoryName, txtPicPath.Text), FileMode.Open, FileAccess.Read)
-                MP3.Seek(0, SeekOrigin.Begin)
-                ReDim picbytes(0 To (MP3.Length - 1))
-                MP3.Read(picbytes, 0, picbytes.Length)
+                Dim PicFile As IO.FileStream = New IO.FileStream(IO.Path.Combine(Me.MP3.FI.DirectoryName, txtPicPath.Text), FileMode.Open, FileAccess.Read)
+                PicFile.Seek(0, SeekOrigin.Begin)
+                ReDim picbytes(0 To (PicFile.Length - 1))
+                PicFile.Read(picbytes, 0, picbytes.Length)
                 PicMStream = New IO.MemoryStream(picbytes)
-                MP3.Close()
+                PicFile.Close()
                 Try
                     APICView.Image = Image.FromStream(PicMStream)
                 Catch ex As Exception

@@ -29,7 +29,7 @@ Partial Public Class frmTAG2Multi
             MainForm.UnDoEnable(True, True)
         End If
 
-        Main.SaveFormSettings(Me)
+        main.SaveFormSettings(Me)
         Me.Close()
     End Sub
 
@@ -285,7 +285,7 @@ Partial Public Class frmTAG2Multi
         Catch ex As Exception
         End Try
 
-        Main.SaveFormSettings(Me)
+        main.SaveFormSettings(Me)
         objSettings.V2Language = cmbCLanguage.SelectedIndex
         SaveToTAG()
         Me.Close()
@@ -480,8 +480,8 @@ Partial Public Class frmTAG2Multi
                 Dim item As ListViewItem = CommentList.FocusedItem
                 ' The item is cloned because the same ListViewItem cannot be inserted while it is
                 ' still in the list. The clone goes to the top and then the original is removed.
-                Dim itemToo As ListViewItem = CType(item.Clone, ListViewItem)
-                CommentList.Items.Insert(0, itemToo)
+                Dim clone As ListViewItem = CType(item.Clone, ListViewItem)
+                CommentList.Items.Insert(0, clone)
                 CommentList.Items.Remove(item)
                 vbooCommentMoved = True
             End If
@@ -493,8 +493,8 @@ Partial Public Class frmTAG2Multi
             ' Same move-to-top pattern as the comments, flagged with vbooLyricsMoved.
             If LyricsList.FocusedItem.Index > 0 Then
                 Dim item As ListViewItem = LyricsList.FocusedItem
-                Dim itemToo As ListViewItem = CType(item.Clone, ListViewItem)
-                LyricsList.Items.Insert(0, itemToo)
+                Dim clone As ListViewItem = CType(item.Clone, ListViewItem)
+                LyricsList.Items.Insert(0, clone)
                 LyricsList.Items.Remove(item)
                 vbooLyricsMoved = True
             End If
@@ -506,8 +506,8 @@ Partial Public Class frmTAG2Multi
             ' Same move-to-top pattern as the comments, flagged with vbooRatingMoved.
             If RatingList.FocusedItem.Index > 0 Then
                 Dim item As ListViewItem = RatingList.FocusedItem
-                Dim itemToo As ListViewItem = CType(item.Clone, ListViewItem)
-                RatingList.Items.Insert(0, itemToo)
+                Dim clone As ListViewItem = CType(item.Clone, ListViewItem)
+                RatingList.Items.Insert(0, clone)
                 RatingList.Items.Remove(item)
                 vbooRatingMoved = True
             End If

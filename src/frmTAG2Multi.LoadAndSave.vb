@@ -24,7 +24,7 @@ Partial Public Class frmTAG2Multi
     ''' The fields start empty: only what is checked or listed is written to the files.
     ''' </summary>
     Private Sub frmTAG2Multi_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Main.LoadFormSettings(Me)
+        main.LoadFormSettings(Me)
         main.FillLists(cmbGenre, cmbCLanguage, cmbLLanguage, cmbArtist, cmbCDescriptor)
         AddToolTips()
         lblInfoStar.Text = objResources.ResStrings("Placeholders")
@@ -119,7 +119,7 @@ Partial Public Class frmTAG2Multi
                 Select Case Lists(i, 2)
                     Case "APIC"
                         ' A bold row is a path relative to each file's folder.
-                        If ListItem.Font.Bold Then Frame.Path = Main.GetRelativePath(MP3.FI.DirectoryName, Frame.Path)
+                        If ListItem.Font.Bold Then Frame.Path = main.GetRelativePath(MP3.FI.DirectoryName, Frame.Path)
                     Case "POPM"
                     Case Else
                         Frame.Content = CheckReplace(TAG, Frame.Content)
