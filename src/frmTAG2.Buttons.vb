@@ -542,8 +542,7 @@ Partial Public Class frmTAG2
 
         End Try
 
-        ' DialogResult.OK and MsgBoxResult.Ok share the value 1, so this comparison holds.
-        If OpenFileDialog.ShowDialog() = MsgBoxResult.Ok Then
+        If OpenFileDialog.ShowDialog() = DialogResult.OK Then
             Try
                 ' PicFStream stays open while the preview is drawn from it. A file that cannot be
                 ' read as an image shows its error message instead.

@@ -6,7 +6,7 @@ Partial Public Class frmTAG2
 
 #Region "Fill and Save"
     ''' <summary>
-    ''' The frames that one field each shows (design.md), in the order of TextFields. The sort
+    ''' The frames that one field each shows, in the order of TextFields. The sort
     ''' names come last: Ver. 2.4 only.
     ''' </summary>
     Private astrTextFIDs() As String = {"TPE1", "TIT2", "TALB", "TBPM", "TMED", "TLEN", "TPE2", "TPE3", "TPE4", "TIT1", "TIT3", "TCOM", "TEXT", "TPUB", "TENC", "TCOP", "TOAL", "TOFN", "TOPE", "TOLY", "TOWN", "WCOM", "WCOP", "WOAF", "WOAR", "WOAS", "WORS", "WPAY", "WPUB", "TSOP", "TSOT", "TSOA"}
@@ -92,7 +92,7 @@ Partial Public Class frmTAG2
             If TypeOf Frame Is V2BinFrame Then
                 ' The printable characters of the data stand for its content.
                 Dim strContent As String = ""
-                If Frame.BinaryData IsNot Nothing Then strContent = Regex.Replace(System.Text.Encoding.GetEncoding(28591).GetString(Frame.BinaryData), "[\x00-\x1F\x7F-\x9F]", "")
+                If Frame.BinaryData IsNot Nothing Then strContent = Regex.Replace(Latin1.GetString(Frame.BinaryData), "[\x00-\x1F\x7F-\x9F]", "")
                 PutRow(NotSupportList, -1, Frame, Frame.FID, strContent)
             End If
         Next
